@@ -5,6 +5,8 @@ Public Class frmEinstellung
         ColorPickerButton1.SelectedColor = Color.FromArgb(CInt(My.Settings.Schriftfarbe))
         ColorPickerButton2.SelectedColor = Color.FromArgb(CInt(My.Settings.Hintergrund))
         ColorPickerButton3.SelectedColor = Color.FromArgb(CInt(My.Settings.Rahmen))
+        ' Abbrechen goes back to the values saved here.
+        My.Settings.Save()
 
         Me.Cursor = Cursors.Default
     End Sub
@@ -38,7 +40,8 @@ Public Class frmEinstellung
     End Sub
 
     Private Sub ButtonX2_Click(sender As Object, e As EventArgs) Handles ButtonX2.Click
-        ' Closes without Save, but settings bound on the tabs are already changed in memory.
+        ' Closes without Save; Reload discards what the bound controls changed in memory.
+        My.Settings.Reload()
         Me.Close()
     End Sub
 
