@@ -48,7 +48,7 @@ Public Class frmEinstellung
     Private Sub chkProtokollierung_CheckedChanged(sender As Object, e As EventArgs) Handles chkProtokollierung.CheckedChanged
         ' The free licence is read from frmMain's label text; resetting the box also writes False
         ' to the bound TastenSpeichern setting.
-        If frmMain.LabelItem3.Text = "FREE" Then
+        If chkProtokollierung.Checked AndAlso frmMain.LabelItem3.Text = "FREE" Then
             chkProtokollierung.Checked = False
             DevComponents.DotNetBar.MessageBoxEx.Show(Me, "Diese Funktion steht nur in der Standrad- oder Gewerbelizenz zur Verfügung.", "Funktion nicht verfügbar", MessageBoxButtons.OK)
         End If

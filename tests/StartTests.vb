@@ -6,6 +6,7 @@ Public Class StartTests
     ' The program's own start (My.Application) opens frmMain; the tile "Programm beenden" ends it and the settings are saved.
     <Fact>
     Sub Programm_startet_und_endet_ueber_die_Kachel()
+        Ui.Schliessen()
         Dim Daten = IO.Path.Combine(IO.Path.GetTempPath(), "tastendruck-start")
         If IO.Directory.Exists(Daten) Then IO.Directory.Delete(Daten, True)
         Dim Start As New ProcessStartInfo("mono", IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Tastendruck.exe")) With {.UseShellExecute = False}
@@ -45,9 +46,9 @@ Public Class StartTests
         Run(Sub() Haupt.LabelItem3.Text = "Standard")
         Kachel(Haupt, "Überwachung starten")
         Dim Anzeige = Run(Function() Forms.Form1)
-        Assert.True(Warten(Function() Anzeige.Visible))
+        Warten(Function() Anzeige.Visible)
         Run(Sub() Haupt.WindowState = FormWindowState.Minimized)
-        Assert.True(Warten(Function() Not Haupt.Visible))
+        Warten(Function() Not Haupt.Visible)
         Run(Sub()
                 Assert.StartsWith("Das Programm ist aktiv.", Haupt.NotifyIcon1.BalloonTipText)
                 Haupt.ÖffnenToolStripMenuItem.PerformClick()
@@ -61,7 +62,7 @@ Public Class StartTests
         Dim Haupt = Ui.Start()
         Kachel(Haupt, "Copyright / Entwickler")
         Dim Fenster = Run(Function() Forms.frmCopyright)
-        Assert.True(Warten(Function() Fenster.Visible))
+        Warten(Function() Fenster.Visible)
         Run(Sub()
                 Assert.Equal("Version " & Ui.Version, Fenster.Label2.Text)
                 Assert.Contains("Entwickler: vendor.example", Fenster.Label3.Text)

@@ -13,6 +13,18 @@ Module Ui
     Friend ReadOnly Version As String = FileVersionInfo.GetVersionInfo(GetType(frmMain).Assembly.Location).ProductVersion
 
     Function Start() As frmMain
+        Schliessen()
+        Return Run(Function()
+                       Einstellungen.Default.Reset()
+                       Einstellungen.Default.Updateserver = "http://127.0.0.1:1/"
+                       Einstellungen.Default.Lizenzserver = "http://127.0.0.1:1/"
+                       Tastendruck.My.MyProject.Forms.frmMain.Show()
+                       Return Tastendruck.My.MyProject.Forms.frmMain
+                   End Function)
+    End Function
+
+    ' Starts the UI thread once and closes what the last test left open.
+    Sub Schliessen()
         If Schleife Is Nothing Then
             Dim Bereit As New ManualResetEvent(False)
             Dim Faden As New Thread(Sub()
@@ -28,17 +40,12 @@ Module Ui
             Bereit.WaitOne()
         End If
         Fehler = Nothing
-        Return Run(Function()
-                       For Each Offen In Application.OpenForms.Cast(Of Form).ToList()
-                           Offen.Dispose()
-                       Next
-                       Einstellungen.Default.Reset()
-                       Einstellungen.Default.Updateserver = "http://127.0.0.1:1/"
-                       Einstellungen.Default.Lizenzserver = "http://127.0.0.1:1/"
-                       Tastendruck.My.MyProject.Forms.frmMain.Show()
-                       Return Tastendruck.My.MyProject.Forms.frmMain
-                   End Function)
-    End Function
+        Run(Sub()
+                For Each Offen In Application.OpenForms.Cast(Of Form).ToList()
+                    Offen.Dispose()
+                Next
+            End Sub)
+    End Sub
 
     Function Run(Of T)(Aufgabe As Func(Of T)) As T
         Return DirectCast(Schleife.Invoke(Aufgabe), T)
@@ -53,15 +60,17 @@ Module Ui
         Schleife.BeginInvoke(Aufgabe)
     End Sub
 
-    Function Warten(Bedingung As Func(Of Boolean), Optional Millisekunden As Integer = 5000) As Boolean
+    ' Waits until the condition holds on the UI thread; fails the test with the caller's line if it does not.
+    Sub Warten(Bedingung As Func(Of Boolean), Optional Millisekunden As Integer = 5000, <Runtime.CompilerServices.CallerFilePath> Optional Datei As String = "", <Runtime.CompilerServices.CallerLineNumber> Optional Zeile As Integer = 0)
         Dim Ende = Now.AddMilliseconds(Millisekunden)
         Do
             If Fehler IsNot Nothing Then Throw New Exception("Fehler im Programm", Fehler)
-            If Run(Bedingung) Then Return True
+            If Run(Bedingung) Then Return
             Thread.Sleep(50)
         Loop While Now < Ende
-        Return False
-    End Function
+        Process.Start("import", "-window root /tmp/fail-" & Zeile & ".png").WaitForExit()
+        Assert.Fail("Gewartet in " & IO.Path.GetFileName(Datei) & ", Zeile " & Zeile)
+    End Sub
 
     ' Clicks the tile with this title, as the user does.
     Sub Kachel(Haupt As frmMain, Titel As String)
@@ -71,10 +80,10 @@ Module Ui
     ' Waits for the message box with this title and gives back its text; it is closed.
     Function Meldung(Titel As String) As String
         Dim Box As Form = Nothing
-        Assert.True(Warten(Function()
-                               Box = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.Text = Titel AndAlso f.GetType.Name = "MessageBoxForm")
-                               Return Box IsNot Nothing
-                           End Function), "keine Meldung " & Titel)
+        Warten(Function()
+                   Box = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.Text = Titel AndAlso f.GetType.Name = "MessageBoxForm")
+                   Return Box IsNot Nothing
+               End Function)
         Return Run(Function()
                        Box.Close()
                        Return CStr(Box.GetType.GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(Box))
@@ -91,6 +100,8 @@ Module Ui
 
     ' Clicks with the mouse at this point of the control.
     Sub Klicken(Element As Control, x As Integer, y As Integer)
+        ' The window manager may still be placing a new window.
+        Thread.Sleep(500)
         Dim Punkt = Run(Function() Element.PointToScreen(New Drawing.Point(x, y)))
         Xdotool("mousemove " & Punkt.X & " " & Punkt.Y & " click 1")
     End Sub
