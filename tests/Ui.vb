@@ -12,12 +12,15 @@ Module Ui
     Private Fehler As Exception
     Friend ReadOnly Version As String = FileVersionInfo.GetVersionInfo(GetType(frmMain).Assembly.Location).ProductVersion
 
-    Function Start() As frmMain
+    ' Vorher sets what the program finds stored when it starts.
+    Function Start(Optional Vorher As Action = Nothing) As frmMain
         Schliessen()
         Return Run(Function()
                        Einstellungen.Default.Reset()
                        Einstellungen.Default.Updateserver = "http://127.0.0.1:1/"
                        Einstellungen.Default.Lizenzserver = "http://127.0.0.1:1/"
+                       Vorher?.Invoke()
+                       Einstellungen.Default.Save()
                        Tastendruck.My.MyProject.Forms.frmMain.Show()
                        Return Tastendruck.My.MyProject.Forms.frmMain
                    End Function)
@@ -40,11 +43,12 @@ Module Ui
             Bereit.WaitOne()
         End If
         Fehler = Nothing
-        Run(Sub()
-                For Each Offen In Application.OpenForms.Cast(Of Form).ToList()
-                    Offen.Dispose()
-                Next
-            End Sub)
+        Warten(Function()
+                   For Each Offen In Application.OpenForms.Cast(Of Form).ToList()
+                       Offen.Close()
+                   Next
+                   Return Application.OpenForms.Count = 0
+               End Function)
     End Sub
 
     Function Run(Of T)(Aufgabe As Func(Of T)) As T
@@ -68,7 +72,6 @@ Module Ui
             If Run(Bedingung) Then Return
             Thread.Sleep(50)
         Loop While Now < Ende
-        Process.Start("import", "-window root /tmp/fail-" & Zeile & ".png").WaitForExit()
         Assert.Fail("Gewartet in " & IO.Path.GetFileName(Datei) & ", Zeile " & Zeile)
     End Sub
 
@@ -81,13 +84,15 @@ Module Ui
     Function Meldung(Titel As String) As String
         Dim Box As Form = Nothing
         Warten(Function()
-                   Box = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.Text = Titel AndAlso f.GetType.Name = "MessageBoxForm")
+                   Box = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.Text = Titel AndAlso f.Visible AndAlso f.GetType.Name = "MessageBoxForm")
                    Return Box IsNot Nothing
                End Function)
-        Return Run(Function()
-                       Box.Close()
-                       Return CStr(Box.GetType.GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(Box))
-                   End Function)
+        Dim Text = Run(Function() CStr(Box.GetType.GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(Box)))
+        Warten(Function()
+                   Box.Close()
+                   Return Not Box.Visible
+               End Function)
+        Return Text
     End Function
 
     Function Xdotool(Argumente As String) As String
