@@ -29,10 +29,6 @@ Public Class Form1
         Timer1.Start()
     End Sub
 
-    Private Sub Form1_Shown(sender As Object, e As EventArgs) Handles MyBase.Shown, MyBase.Resize
-        Platzieren()
-    End Sub
-
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
         ' A key that went down since the last tick was pressed with the modifiers held then or now.
         Dim Jetzt As New List(Of String)
@@ -69,14 +65,14 @@ Public Class Form1
         Panel1.Top = 3
         Label1.Left = ((Panel1.Width / 2) - (Label1.Width / 2))
         Label1.Top = ((Panel1.Height / 2) - (Label1.Height / 2))
-        Platzieren()
         Timer2.Stop()
         Timer2.Start()
         If Protokollieren Then My.Computer.FileSystem.WriteAllText(Protokolldatei, Now.ToString("dd.MM.yyyy HH:mm:ss") & vbTab & Text & vbCrLf, True)
     End Sub
 
-    ' Puts the window where the position setting that is on says, in the screen's working area.
-    Private Sub Platzieren()
+    ' Puts the window where the position setting that is on says, in the screen's working area;
+    ' again whenever its size changes.
+    Private Sub Platzieren() Handles MyBase.Shown, MyBase.Resize
         Dim Bereich = Screen.PrimaryScreen.WorkingArea
         Dim x = Bereich.Left, y = Bereich.Top
         With My.Settings

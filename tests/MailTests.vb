@@ -25,9 +25,14 @@ Public Class MailTests
             Spaeter(Sub() Sterne.ButtonX1.PerformClick())
             Meldung("Bewertung übermittelt")
             Assert.Contains("Bewertet mit <b>4</b> Sternen<br><br><i>Gut &lt;3</i><br><br>### <a href=""kunde@example.org"">", Server.Text)
+            ' A new frmStars reads the stored rating, as after a restart.
             Run(Sub() Sterne.Close())
+            Warten(Function() Not Sterne.Visible)
+            Run(Sub()
+                    Sterne.Dispose()
+                    Einstellungen.Default.Reload()
+                End Sub)
         End Using
-        Run(Sub() Einstellungen.Default.Reload())
         Dim Wieder = Dialog(Haupt, "Bewerten Sie uns", Function() Forms.frmStars)
         Assert.Equal(4, Run(Function() Wieder.RatingStar1.RatingValue))
         Spaeter(Sub() Wieder.ButtonX1.PerformClick())
