@@ -10,8 +10,9 @@ Public Class Form1
 
     ' Modifier keys are shown only together with another key.
     Private ReadOnly Modifikatoren As New Dictionary(Of Integer, String) From {{17, "Strg"}, {18, "Alt"}, {16, "Umschalt"}, {91, "Win"}, {92, "Win"}}
-    Private Zuletzt As New List(Of String)
     Private ReadOnly Maustasten As New Dictionary(Of Integer, String) From {{1, "Linksklick"}, {2, "Rechtsklick"}, {4, "Mittelklick"}}
+    ' The modifiers held at the last tick.
+    Private Zuletzt As New List(Of String)
 
     ' The free edition's display writes no key log.
     Protected Overridable ReadOnly Property Protokollieren As Boolean
