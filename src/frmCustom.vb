@@ -7,7 +7,7 @@ Public Class frmCustom
 
 
     Declare Function ReleaseCapture Lib "user32" () As Integer
-    Declare Function SendMessage Lib "user32" Alias "SendMessageA" (ByVal hwnd As Integer, ByVal wMsg As Integer, ByVal wParam As Integer, ByRef lParam As Object) As Integer
+    Declare Function SendMessage Lib "user32" Alias "SendMessageA" (ByVal hwnd As Integer, ByVal wMsg As Integer, ByVal wParam As Integer, ByVal lParam As Integer) As Integer
 
     Private Sub frmCustom_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.TopMost = True

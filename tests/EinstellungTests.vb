@@ -46,6 +46,29 @@ Public Class EinstellungTests
             End Sub)
     End Sub
 
+    ' Own position: the position window is moved by the window manager and a press on its handle
+    ' records the place, which Übernehmen stores and the display then takes.
+    <Fact>
+    Sub Eigene_Position_wird_mit_dem_Griff_bestimmt()
+        Dim Haupt = Ui.Start()
+        Dim Dialog = Oeffnen(Haupt)
+        Run(Sub() Dialog.SuperTabControl1.SelectedTabIndex = 1)
+        Klicken(Dialog.CheckBoxX8, 8, 8)
+        Dim Position = Run(Function() Forms.frmCustom)
+        Warten(Function() Position.Visible)
+        ' Moved by the window manager, as a user moves it (openbox: Alt + drag), once it is placed.
+        Xdotool("sleep 0.5 mousemove 20 20 keydown alt mousedown 1 mousemove 170 270 sleep 0.1 mousemove 320 520 sleep 0.1 mouseup 1 keyup alt")
+        Warten(Function() Position.Location = New Drawing.Point(300, 500))
+        Klicken(Position.SymbolBox1, 5, 5)
+        Warten(Function() Dialog.LabelX4.Text = "500" AndAlso Dialog.LabelX5.Text = "300")
+        Run(Sub() Dialog.ButtonX1.PerformClick())
+        Run(Sub() Einstellungen.Default.Reload())
+        Assert.Equal({500, 300}, Run(Function() {Einstellungen.Default.Top, Einstellungen.Default.Left}))
+        Kachel(Haupt, "Überwachung starten")
+        Dim Anzeige = Run(Function() Forms.Form2)
+        Warten(Function() Anzeige.Visible AndAlso Anzeige.Location = New Drawing.Point(300, 500))
+    End Sub
+
     <Fact>
     Sub Protokoll_ist_in_FREE_nicht_verfuegbar()
         Dim Haupt = Ui.Start()

@@ -103,12 +103,12 @@ Module Ui
         End Using
     End Function
 
-    ' Clicks with the mouse at this point of the control.
+    ' Clicks with the mouse at this point of the control, pressed as long as a user presses.
     Sub Klicken(Element As Control, x As Integer, y As Integer)
         ' The window manager may still be placing a new window.
         Thread.Sleep(500)
         Dim Punkt = Run(Function() Element.PointToScreen(New Drawing.Point(x, y)))
-        Xdotool("mousemove " & Punkt.X & " " & Punkt.Y & " click 1")
+        Xdotool("mousemove " & Punkt.X & " " & Punkt.Y & " mousedown 1 sleep 0.1 mouseup 1")
     End Sub
 End Module
 

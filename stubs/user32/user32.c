@@ -101,7 +101,7 @@ int ReleaseCapture(void)
     return 1;
 }
 
-int SendMessageA(int hwnd, int msg, int wparam, void *lparam)
+int SendMessageA(int hwnd, int msg, int wparam, int lparam)
 {
     return 0;
 }
