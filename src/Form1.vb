@@ -118,7 +118,6 @@ Public Class Form1
     End Sub
 
     Private Sub Form1_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
-        NotifyIcon1.Visible = False
         frmMain.LabelItem1.Text = "Überwachung deaktiviert"
     End Sub
 End Class

@@ -74,6 +74,12 @@ Public Class frmCustom
 
     End Sub
 
+    ' Hides the icon so it does not stay in the tray after the form has closed; a form closed before
+    ' it was shown is only disposed.
+    Private Sub frmCustom_Disposed(sender As Object, e As EventArgs) Handles MyBase.Disposed
+        NotifyIcon1.Visible = False
+    End Sub
+
     Private Sub frmCustom_Shown(sender As Object, e As EventArgs) Handles MyBase.Shown
         Me.Width = Label1.Width + 14
         Label1.Left = ((Panel1.Width / 2) - (Label1.Width / 2))

@@ -39,6 +39,13 @@ Public Class frmEinstellung
         End If
     End Sub
 
+    Private Sub frmEinstellung_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+        ' The position window closes with this dialog, which owns it.
+        For Each Fenster In OwnedForms
+            Fenster.Close()
+        Next
+    End Sub
+
     Private Sub ButtonX2_Click(sender As Object, e As EventArgs) Handles ButtonX2.Click
         ' Closes without Save; Reload discards what the bound controls changed in memory.
         My.Settings.Reload()

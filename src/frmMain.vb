@@ -83,8 +83,9 @@ Public Class frmMain
 
     End Sub
 
-    Private Sub frmMain_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
-        ' Hides the icon so it does not stay in the tray after the form has closed.
+    Private Sub frmMain_FormClosed(sender As Object, e As EventArgs) Handles MyBase.FormClosed, MyBase.Disposed
+        ' Hides the icon so it does not stay in the tray after the form has closed (Mono's
+        ' Application.Exit disposes the form without FormClosed).
         NotifyIcon1.Visible = False
     End Sub
 

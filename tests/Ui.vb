@@ -41,6 +41,8 @@ Module Ui
             Faden.SetApartmentState(ApartmentState.STA)
             Faden.Start()
             Bereit.WaitOne()
+            ' Forms left open keep their tray icons, and Mono's finalizer then hangs at the end of the run.
+            AddHandler AppDomain.CurrentDomain.DomainUnload, Sub(s, e) Schliessen()
         End If
         Fehler = Nothing
         Warten(Function()
