@@ -187,12 +187,37 @@ Namespace DevComponents.DotNetBar.Controls
         Inherits LabelX
     End Class
 
+    ' A text box that shows its watermark in grey while it is empty and not focused; the watermark is
+    ' only drawn over the box, never its Text.
     Public Class TextBoxX
         Inherits TextBox
         Public Property Border As New ElementStyle
         Public Property DisabledBackColor As Color
         Public Property PreventEnterBeep As Boolean
         Public Property WatermarkText As String
+
+        Protected Overrides Sub WndProc(ByRef m As Message)
+            MyBase.WndProc(m)
+            Const WM_PAINT = &HF
+            If m.Msg = WM_PAINT AndAlso Text = "" AndAlso Not Focused AndAlso WatermarkText <> "" Then
+                ' Beside a vertical scroll bar, not under it.
+                Dim Area = ClientRectangle
+                If ScrollBars = ScrollBars.Vertical OrElse ScrollBars = ScrollBars.Both Then Area.Width -= SystemInformation.VerticalScrollBarWidth
+                Using Canvas = CreateGraphics()
+                    TextRenderer.DrawText(Canvas, WatermarkText, Font, Area, Color.Gray, TextFormatFlags.WordBreak)
+                End Using
+            End If
+        End Sub
+
+        Protected Overrides Sub OnEnter(e As EventArgs)
+            MyBase.OnEnter(e)
+            Invalidate()
+        End Sub
+
+        Protected Overrides Sub OnLeave(e As EventArgs)
+            MyBase.OnLeave(e)
+            Invalidate()
+        End Sub
     End Class
 
     ' A check box; in radio style, checking it unchecks the other radio-style boxes beside it.
