@@ -83,6 +83,12 @@ Public Class frmMain
 
     End Sub
 
+    Private Sub frmMain_FormClosing(sender As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing
+        ' The title-bar X also closes the display, as the tile "Programm beenden" does.
+        Form1.Close()
+        Form2.Close()
+    End Sub
+
     Private Sub frmMain_FormClosed(sender As Object, e As EventArgs) Handles MyBase.FormClosed, MyBase.Disposed
         ' Hides the icon so it does not stay in the tray after the form has closed (Mono's
         ' Application.Exit disposes the form without FormClosed).

@@ -7,9 +7,10 @@ Public Class AnzeigeTests
         Return If(IO.File.Exists(Form1.Protokolldatei), IO.File.ReadAllLines(Form1.Protokolldatei), {})
     End Function
 
-    ' FREE: the tile opens Form2, which shows keys with their modifiers and never writes the key log.
+    ' FREE: the tile opens Form2, which shows keys with their modifiers and never writes the key log;
+    ' closing the main window closes it.
     <Fact>
-    Sub Freie_Anzeige_zeigt_Tasten_ohne_Protokoll()
+    Sub Freie_Anzeige_zeigt_Tasten_ohne_Protokoll_und_endet_mit_dem_Hauptfenster()
         Dim Haupt = Ui.Start()
         IO.File.Delete(Form1.Protokolldatei)
         Run(Sub() Einstellungen.Default.TastenSpeichern = True)
@@ -23,6 +24,9 @@ Public Class AnzeigeTests
         Assert.Equal("Überwachung aktiviert", Run(Function() Haupt.LabelItem1.Text))
         Warten(Function() Anzeige.Label1.Text = "", 3000)
         Assert.Empty(Zeilen())
+        ' The main window's title-bar X also closes the display.
+        Run(Sub() Haupt.Close())
+        Assert.True(Run(Function() Anzeige.IsDisposed))
     End Sub
 
     ' Standard: Shift+F1 opens Form1 in the colours, opacity and place of the settings; clicks and
