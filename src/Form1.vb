@@ -110,7 +110,7 @@ Public Class Form1
     End Sub
 
     Private Sub EinstellungenToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles EinstellungenToolStripMenuItem.Click
-        frmEinstellung.ShowDialog()
+        If frmEinstellung.Visible Then frmEinstellung.Activate() Else frmEinstellung.ShowDialog()
     End Sub
 
     Private Sub BeendenToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles BeendenToolStripMenuItem.Click

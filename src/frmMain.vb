@@ -43,6 +43,7 @@ Public Class frmMain
         Form1.Close()
         Me.Visible = True
         Me.Show()
+        Me.WindowState = FormWindowState.Normal
     End Sub
 
     Private Sub MetroTileItem5_Click(sender As Object, e As EventArgs) Handles MetroTileItem5.Click
@@ -104,7 +105,8 @@ Public Class frmMain
     End Sub
 
     Private Sub EinstellungenToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles EinstellungenToolStripMenuItem.Click
-        frmEinstellung.ShowDialog()
+        ' Opened from the tile, the settings are already shown (not as a dialog): bring them to the front.
+        If frmEinstellung.Visible Then frmEinstellung.Activate() Else frmEinstellung.ShowDialog()
     End Sub
 
     Private Sub MetroTilePanel1_ItemClick(sender As Object, e As EventArgs) Handles MetroTilePanel1.ItemClick

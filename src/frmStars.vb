@@ -17,24 +17,26 @@ Public Class frmStars
 			My.Settings.Sterne = CInt(RatingStar1.RatingValue)
 			My.Settings.Save()
 
-			Dim eMail As New MailMessage()
+			Using eMail As New MailMessage()
 
-			EMailText()
+				EMailText()
 
-			eMail.From = New MailAddress("support@vendor.example")
-			eMail.To.Add("orders@vendor.example")
-			eMail.Bcc.Add("info@vendor.example")
-			eMail.Subject = "Bewertung von Tastendruck V" & Application.ProductVersion
-			eMail.IsBodyHtml = True
-			eMail.Body = MailText
+				eMail.From = New MailAddress("support@vendor.example")
+				eMail.To.Add("orders@vendor.example")
+				eMail.Bcc.Add("info@vendor.example")
+				eMail.Subject = "Bewertung von Tastendruck V" & Application.ProductVersion
+				eMail.IsBodyHtml = True
+				eMail.Body = MailText
 
-			Dim SmtpClient As New SmtpClient("mail.vendor.example") With {
-				.Port = 25,
-				.EnableSsl = False,
-				.Credentials = New Net.NetworkCredential("mailuser@vendor.example", "<SMTP_PASSWORD>")
-			}
+				Using SmtpClient As New SmtpClient("mail.vendor.example") With {
+					.Port = 25,
+					.EnableSsl = True,
+					.Credentials = New Net.NetworkCredential("mailuser@vendor.example", "<SMTP_PASSWORD>")
+				}
 
-			SmtpClient.Send(eMail)
+					SmtpClient.Send(eMail)
+				End Using
+			End Using
 
 			MessageBoxEx.Show("Vielen Dank, wir haben Ihre Bewertung erhalten." & vbCrLf & "Wenn Sie eine E-Mail Adresse angegeben haben," & vbCrLf & "dann werden wir Ihnen in Kürze antworten.", "Bewertung übermittelt", MessageBoxButtons.OK, MessageBoxIcon.Information)
 

@@ -15,6 +15,8 @@ Public Class EinstellungTests
     Sub Uebernehmen_speichert_und_Abbrechen_verwirft()
         Dim Haupt = Ui.Start()
         Dim Dialog = Oeffnen(Haupt)
+        ' The tray's entry, with the settings already open from the tile.
+        Run(Sub() Haupt.EinstellungenToolStripMenuItem.PerformClick())
         Run(Sub()
                 Dialog.ColorPickerButton1.SelectedColor = Drawing.Color.Red
                 Dialog.IntegerInput1.Value = 60

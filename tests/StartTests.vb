@@ -55,6 +55,8 @@ Public Class StartTests
                 Assert.True(Anzeige.IsDisposed)
                 Assert.Equal("Überwachung deaktiviert", Haupt.LabelItem1.Text)
             End Sub)
+        ' Back on screen and no longer minimised (Mono's Visible may stay False, so the screen is asked).
+        Warten(Function() Haupt.WindowState = FormWindowState.Normal AndAlso Xdotool("search --onlyvisible --name ""^Tastendruck V""") <> "")
     End Sub
 
     <Fact>

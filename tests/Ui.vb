@@ -114,7 +114,7 @@ Module Ui
     End Sub
 End Module
 
-' Debian's Python serves the stand-ins: aiosmtpd the mail server, http.server the update and licence servers.
+' Debian's Python serves the stand-ins: aiosmtpd the mail server (stubs/mail), http.server the update and licence servers.
 Class Dienst
     Implements IDisposable
     Private ReadOnly Prozess As Process
@@ -137,8 +137,17 @@ Class Dienst
         Next
     End Sub
 
+    ' The mail stand-in of stubs/mail, with a certificate made for it that only these tests trust.
     Shared Function Mail() As Dienst
-        Return New Dienst("-m aiosmtpd -n -l 127.0.0.1:25", 25)
+        Dim Ordner = IO.Path.Combine(IO.Path.GetTempPath(), "tastendruck-mail")
+        Dim Zertifikat = IO.Path.Combine(Ordner, "mail.crt")
+        If Not IO.File.Exists(Zertifikat) Then
+            IO.Directory.CreateDirectory(Ordner)
+            Process.Start(New ProcessStartInfo("openssl", "req -x509 -newkey rsa:2048 -nodes -days 3650 -subj /CN=mail.vendor.example -keyout " & Ordner & "/mail.key -out " & Zertifikat) With {.UseShellExecute = False, .RedirectStandardError = True}).WaitForExit()
+        End If
+        Dim Eigenes = New Security.Cryptography.X509Certificates.X509Certificate(Zertifikat).GetCertHashString()
+        Net.ServicePointManager.ServerCertificateValidationCallback = Function(s, Gezeigt, Kette, Fehler) Gezeigt.GetCertHashString() = Eigenes
+        Return New Dienst(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "mailserver.py") & " " & Zertifikat & " " & Ordner & "/mail.key", 25)
     End Function
 
     ' Serves the folder's files on port 8765.
