@@ -105,6 +105,11 @@ Module Ui
         End Using
     End Function
 
+    ' Presses the keys as long as a user presses them, and pauses before the next.
+    Sub Taste(Folge As String)
+        Xdotool("keydown " & Folge & " sleep 0.1 keyup " & Folge & " sleep 0.1")
+    End Sub
+
     ' Clicks with the mouse at this point of the control, pressed as long as a user presses.
     Sub Klicken(Element As Control, x As Integer, y As Integer)
         ' The window manager may still be placing a new window.
