@@ -9,10 +9,6 @@ Public Class frmStars
 
 	Private Sub ButtonX1_Click(sender As Object, e As EventArgs) Handles ButtonX1.Click
 		Try
-			'Bewertung lokal speichern
-			My.Settings.Sterne = CInt(RatingStar1.RatingValue)
-			My.Settings.Save()
-
 			'Bewertung zunächst lokal speichern
 			My.Settings.Sterne = CInt(RatingStar1.RatingValue)
 			My.Settings.Save()
