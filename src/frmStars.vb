@@ -10,7 +10,7 @@ Public Class frmStars
 	Private Sub ButtonX1_Click(sender As Object, e As EventArgs) Handles ButtonX1.Click
 		Try
 			'Bewertung zunächst lokal speichern
-			My.Settings.Sterne = CInt(RatingStar1.RatingValue)
+			My.Settings.Sterne = RatingStar1.RatingValue
 			My.Settings.Save()
 
 			Using eMail As New MailMessage()
