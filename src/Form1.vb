@@ -9,8 +9,8 @@ Public Class Form1
     Friend Shared ReadOnly Protokolldatei As String = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments), "Tastendruck-Protokoll.txt")
 
     ' Modifier keys are shown only together with another key.
-    Private ReadOnly Modifikatoren As New Dictionary(Of Integer, String) From {{17, "Strg"}, {18, "Alt"}, {16, "Umschalt"}, {91, "Win"}, {92, "Win"}}
-    Private ReadOnly Maustasten As New Dictionary(Of Integer, String) From {{1, "Linksklick"}, {2, "Rechtsklick"}, {4, "Mittelklick"}}
+    Private ReadOnly Modifikatoren As New Dictionary(Of Integer, String) From {{Keys.ControlKey, "Strg"}, {Keys.Menu, "Alt"}, {Keys.ShiftKey, "Umschalt"}, {Keys.LWin, "Win"}, {Keys.RWin, "Win"}}
+    Private ReadOnly Maustasten As New Dictionary(Of Integer, String) From {{Keys.LButton, "Linksklick"}, {Keys.RButton, "Rechtsklick"}, {Keys.MButton, "Mittelklick"}}
     ' The modifiers held at the last tick.
     Private Zuletzt As New List(Of String)
 
@@ -40,7 +40,7 @@ Public Class Form1
         Zuletzt = Jetzt
 
         For vk = 1 To 254
-            If Modifikatoren.ContainsKey(vk) OrElse (vk >= 160 AndAlso vk <= 165) OrElse (GetAsyncKeyState(vk) And 1) = 0 Then Continue For
+            If Modifikatoren.ContainsKey(vk) OrElse (vk >= Keys.LShiftKey AndAlso vk <= Keys.RMenu) OrElse (GetAsyncKeyState(vk) And 1) = 0 Then Continue For
             If Maustasten.ContainsKey(vk) Then
                 If My.Settings.Mausklick Then My.Computer.Audio.Play(My.Resources.Klick, AudioPlayMode.Background)
                 If My.Settings.Mausklick_mText Then Anzeigen(Gehalten & Maustasten(vk))
