@@ -66,14 +66,15 @@ Public Class Form1
         Panel1.Top = 3
         Label1.Left = ((Panel1.Width / 2) - (Label1.Width / 2))
         Label1.Top = ((Panel1.Height / 2) - (Label1.Height / 2))
+        Platzieren()
         Timer2.Stop()
         Timer2.Start()
         If Protokollieren Then My.Computer.FileSystem.WriteAllText(Protokolldatei, Now.ToString("dd.MM.yyyy HH:mm:ss") & vbTab & Text & vbCrLf, True)
     End Sub
 
     ' Puts the window where the position setting that is on says, in the screen's working area;
-    ' again whenever its size changes.
-    Private Sub Platzieren() Handles MyBase.Shown, MyBase.Resize
+    ' again for each shown text, once the window has its width (Mono's Resize comes too early).
+    Private Sub Platzieren() Handles MyBase.Shown
         Dim Bereich = Screen.PrimaryScreen.WorkingArea
         Dim x = Bereich.Left, y = Bereich.Top
         With My.Settings

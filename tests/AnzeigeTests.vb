@@ -52,11 +52,15 @@ Public Class AnzeigeTests
         Warten(Function() Anzeige.Visible)
         Xdotool("mousemove 600 1000 mousedown 1 sleep 0.1 mouseup 1")
         Warten(Function() Anzeige.Label1.Text = "Linksklick")
-        Taste("b")
-        Warten(Function() Anzeige.Label1.Text = "B")
+        ' A text wider than "Bereit!" still ends at the right edge, once Mono has heard back from the X server.
+        Threading.Thread.Sleep(500)
         Run(Sub()
                 Dim Bereich = Screen.PrimaryScreen.WorkingArea
                 Assert.Equal(New Drawing.Point(Bereich.Right - Anzeige.Width, Bereich.Top), Anzeige.Location)
+            End Sub)
+        Taste("b")
+        Warten(Function() Anzeige.Label1.Text = "B")
+        Run(Sub()
                 Assert.Equal(0.8, Anzeige.Opacity, 2)
                 Assert.Equal(Drawing.Color.Yellow.ToArgb, Anzeige.Panel1.BackColor.ToArgb)
                 Anzeige.StoppToolStripMenuItem.PerformClick()
