@@ -158,7 +158,14 @@ Namespace DevComponents.DotNetBar
         End Function
 
         Public Shared Function Show(text As String, caption As String, buttons As MessageBoxButtons, icon As MessageBoxIcon) As DialogResult
-            Return MessageBox.Show(text, caption, buttons, icon)
+            ' Mono leaves its message form owned by the active dialog and undisposed; its finalizer at exit
+            ' lays out that dialog again after its fonts are gone and ends the process. So it goes here.
+            Dim Owner = Form.ActiveForm
+            Show = MessageBox.Show(text, caption, buttons, icon)
+            If Owner Is Nothing Then Return Show
+            For Each Message In Owner.OwnedForms.Where(Function(f) f.GetType.FullName = "System.Windows.Forms.MessageBox+MessageBoxForm")
+                Message.Dispose()
+            Next
         End Function
     End Class
 
